@@ -24,9 +24,7 @@ Public Class Form1
                 .DataSource = bdConn.GetDadosDataSetProdutos(cboCategorias.SelectedIndex + 1).Tables(0)
                 .DisplayMember = "nome"
                 .ValueMember = "produtoid"
-                ' With no products this index is out of range and throws; the catch below shows
-                ' it.
-                .SelectedIndex = 0
+                If .Items.Count > 0 Then .SelectedIndex = 0 Else .Text = ""
             End With
         Catch ex As Exception
             MessageBox.Show(" Erro " & ex.Message)

@@ -27,4 +27,25 @@ Public Class Form1Tests
             Assert.Equal({"Queijo", "Leite", "Manteiga"}, Itens(form, "cboProdutos"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CategoriaSemProdutosDeixaAListaVaziaSemMensagem()
+        Using form As New SincronizandoCombobox.Form1, relogio As New Timer With {.Interval = 500}
+            Dim outrasJanelas As New List(Of String)
+            AddHandler relogio.Tick,
+                Sub()
+                    For Each janela As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToArray()
+                        outrasJanelas.Add(janela.Text)
+                        janela.Close()
+                    Next
+                End Sub
+            form.Show()
+            relogio.Start()
+            CType(form.Controls("cboCategorias"), ComboBox).SelectedIndex = 3
+
+            Assert.Empty(outrasJanelas)
+            Assert.Empty(Itens(form, "cboProdutos"))
+            Assert.Equal("", form.Controls("cboProdutos").Text)
+        End Using
+    End Sub
 End Class
