@@ -31,4 +31,7 @@ Public Class Form1
         End Try
 
     End Sub
+    Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class

@@ -48,4 +48,14 @@ Public Class Form1Tests
             Assert.Equal("", form.Controls("cboProdutos").Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SairFechaOFormulario()
+        Using form As New SincronizandoCombobox.Form1
+            form.Show()
+            CType(form.Controls("btnSair"), Button).PerformClick()
+
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
 End Class
