@@ -10,7 +10,7 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth >/dev/null
 fi
 
-pg_lsclusters -h | grep -q online || pg_ctlcluster 15 main start
+pg_lsclusters -h | grep online >/dev/null || pg_ctlcluster 15 main start
 
 psql_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtA "$@"; }
 [ -n "$(psql_postgres -c "SELECT 1 FROM pg_roles WHERE rolname = 'sincronizando'")" ] ||
