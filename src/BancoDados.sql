@@ -1,5 +1,5 @@
--- Tabelas e dados de exemplo do SincronizandoCombobox. Os ids das categorias vão de 1 a N:
--- o formulário transforma o índice da categoria escolhida no seu id.
+-- Tabelas e dados de exemplo do SincronizandoCombobox. Os ids das categorias têm uma lacuna
+-- (não há a 3), como depois de apagar uma categoria: o formulário usa o id da categoria escolhida.
 DROP TABLE IF EXISTS produtos;
 DROP TABLE IF EXISTS categorias;
 
@@ -17,16 +17,16 @@ CREATE TABLE produtos (
 INSERT INTO categorias VALUES
     (1, 'Bebidas'),
     (2, 'Condimentos'),
-    (3, 'Laticínios'),
-    (4, 'Congelados');
+    (4, 'Laticínios'),
+    (5, 'Congelados');
 
--- A categoria 4 (Congelados) não tem produtos.
+-- A categoria 5 (Congelados) não tem produtos.
 INSERT INTO produtos VALUES
     (1, 'Café', 1),
     (2, 'Chá', 1),
     (3, 'Suco de laranja', 1),
     (4, 'Mostarda', 2),
     (5, 'Ketchup', 2),
-    (6, 'Queijo', 3),
-    (7, 'Leite', 3),
-    (8, 'Manteiga', 3);
+    (6, 'Queijo', 4),
+    (7, 'Leite', 4),
+    (8, 'Manteiga', 4);

@@ -21,7 +21,7 @@ Public Class Form1
             Dim bdConn As AcessoBD = New AcessoBD()
 
             With cboProdutos
-                .DataSource = bdConn.GetDadosDataSetProdutos(cboCategorias.SelectedIndex + 1).Tables(0)
+                .DataSource = bdConn.GetDadosDataSetProdutos(cboCategorias.SelectedItem("categoriaid")).Tables(0)
                 .DisplayMember = "nome"
                 .ValueMember = "produtoid"
                 If .Items.Count > 0 Then .SelectedIndex = 0 Else .Text = ""
